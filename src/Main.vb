@@ -1,0 +1,5 @@
+Namespace WinPhone
+    Public Class Main
+
+    End Class
+End Namespace
